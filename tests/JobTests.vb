@@ -23,8 +23,7 @@ Public Class JobTests
 
     <Fact>
     Public Sub NewGameOpensAFullBoardWithTheClockAndMusic()
-        Dim menu = MyProject.Forms.Game_Menu
-        menu.Show()
+        Dim menu = OpenMenu()
         Raise(menu.btnNewGame, "OnClick")
         Assert.True(menu.IsDisposed)
         Dim board = OpenForm(Of Main)()
@@ -187,8 +186,7 @@ Public Class JobTests
 
     <Fact>
     Public Sub InstructionsShowTheRulesFromMenuAndBoard()
-        Dim menu = MyProject.Forms.Game_Menu
-        menu.Show()
+        Dim menu = OpenMenu()
         Raise(menu.btnInstructions, "OnClick")
         Dim instructions = OpenForm(Of Instructions)()
         Assert.Contains("10 points", instructions.rtbGameInstructions.Text)
@@ -202,8 +200,7 @@ Public Class JobTests
 
     <Fact>
     Public Sub CreditsCycleEveryTickAndReturnToTheMenu()
-        Dim menu = MyProject.Forms.Game_Menu
-        menu.Show()
+        Dim menu = OpenMenu()
         Raise(menu.btnCredits, "OnClick")
         Assert.True(menu.IsDisposed)
         Dim credits = OpenForm(Of Credits)()

@@ -90,8 +90,7 @@ Public Class RuleTests
         Storage.Level = 1
         Storage.TimeRemainingTicker = 1
 
-        Dim menu = MyProject.Forms.Game_Menu
-        menu.Show()
+        Dim menu = OpenMenu()
         Raise(menu.btnLoadGame, "OnClick")
         Assert.True(menu.IsDisposed)
         Assert.Equal("Loading", OpenForm(Of Save_Load_Menu)().lblSaveLoad.Text)

@@ -49,6 +49,12 @@ Public MustInherit Class GameTest
         Return DirectCast(control.BackgroundImage, Bitmap).GetPixel(0, 0) = image.GetPixel(0, 0)
     End Function
 
+    ''' <summary>The menu, opened as the program opens it at the start.</summary>
+    Protected Shared Function OpenMenu() As Game_Menu
+        MyProject.Forms.Game_Menu.Show()
+        Return OpenForm(Of Game_Menu)()
+    End Function
+
     ''' <summary>A new game's board, opened as the menu's New Game opens it.</summary>
     Protected Function NewBoard() As Main
         Storage.Sound = True
