@@ -102,6 +102,7 @@ Public Class Main
                     Blocks(index).BackgroundImage = My.Resources.ice_bomb_block
                 Else
                     Blocks(index).BackgroundImage = My.Resources.ice_block
+                    Ticker1(index) = 0
                 End If
                 Ticker2(index) = 0
             End If

@@ -25,7 +25,7 @@ Public Class Save_Load_Menu
             Dim file As New StreamWriter("BlockBuster.bbs")
             saveFileString.Serialize(file, storageWrite)
             file.Close()
-        ElseIf Storage.Loading = True Then
+        ElseIf Storage.Loading = True AndAlso File.Exists("BlockBuster.bbs") Then
             lblSaveLoad.Text = "Loading"
             Dim loadFileString As New XmlSerializer(GetType(Storage))
             Dim stream As New FileStream("BlockBuster.bbs", FileMode.Open)

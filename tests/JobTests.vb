@@ -161,7 +161,13 @@ Public Class JobTests
 
     <Fact>
     Public Sub LoadReopensTheBoardWithTheSavedGame()
-        Dim board = NewBoard()
+        ' With nothing saved yet, Load reopens the board with the game as it stood.
+        Raise(NewBoard().btn_Load, "OnClick")
+        Dim loadingNothing = OpenForm(Of Save_Load_Menu)()
+        Assert.True(loadingNothing.Visible)
+        Tick(loadingNothing.Timer1, 20)
+        Dim board = OpenForm(Of Main)()
+        Assert.Equal("500", board.lblTimeReaming.Text)
         Storage.PlayerPoints = 230
         Storage.Level = 2
         Storage.TimeRemainingTicker = 345

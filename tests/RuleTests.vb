@@ -28,6 +28,20 @@ Public Class RuleTests
         Tick(board.Timer, 10)
         Assert.Equal(0, Storage.PlayerPoints)
         Assert.True(IsBlock(block))
+
+        ' A bomb made from a popping block and rerolled into ice stays idle until clicked, then pops.
+        Dim popping = FirstIce(board)
+        Raise(popping, "OnClick")
+        Tick(board.Timer, 2)
+        Do
+            Raise(popping, "OnClick")
+            Raise(popping, "OnClick")
+        Loop Until Shows(popping, Art.ice_block)
+        Tick(board.Timer, 10)
+        Assert.Equal(0, Storage.PlayerPoints)
+        Raise(popping, "OnClick")
+        Tick(board.Timer)
+        Assert.True(Shows(popping, Art.Frame_1))
     End Sub
 
     <Fact>
