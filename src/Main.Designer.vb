@@ -25,10 +25,10 @@ Partial Class Main
         Me.components = New System.ComponentModel.Container()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Main))
         Me.Timer = New System.Windows.Forms.Timer(Me.components)
-        Me.btn_GameMenu = New System.Windows.Forms.Button()
+        Me.btn_Instructions = New System.Windows.Forms.Button()
         Me.btn_Save = New System.Windows.Forms.Button()
         Me.btn_Load = New System.Windows.Forms.Button()
-        Me.btn_ResetBoard = New System.Windows.Forms.Button()
+        Me.btn_MoreGames = New System.Windows.Forms.Button()
         Me.lblTimeReaming = New System.Windows.Forms.Label()
         Me.lblPoints = New System.Windows.Forms.Label()
         Me.lblLevel = New System.Windows.Forms.Label()
@@ -50,13 +50,13 @@ Partial Class Main
         '
         Me.Timer.Interval = 60
         '
-        'btn_GameMenu
+        'btn_Instructions
         '
-        Me.btn_GameMenu.Location = New System.Drawing.Point(834, 254)
-        Me.btn_GameMenu.Name = "btn_GameMenu"
-        Me.btn_GameMenu.Size = New System.Drawing.Size(129, 32)
-        Me.btn_GameMenu.TabIndex = 29
-        Me.btn_GameMenu.UseVisualStyleBackColor = True
+        Me.btn_Instructions.Location = New System.Drawing.Point(834, 254)
+        Me.btn_Instructions.Name = "btn_Instructions"
+        Me.btn_Instructions.Size = New System.Drawing.Size(129, 32)
+        Me.btn_Instructions.TabIndex = 29
+        Me.btn_Instructions.UseVisualStyleBackColor = True
         '
         'btn_Save
         '
@@ -74,13 +74,13 @@ Partial Class Main
         Me.btn_Load.TabIndex = 31
         Me.btn_Load.UseVisualStyleBackColor = True
         '
-        'btn_ResetBoard
+        'btn_MoreGames
         '
-        Me.btn_ResetBoard.Location = New System.Drawing.Point(834, 493)
-        Me.btn_ResetBoard.Name = "btn_ResetBoard"
-        Me.btn_ResetBoard.Size = New System.Drawing.Size(129, 32)
-        Me.btn_ResetBoard.TabIndex = 32
-        Me.btn_ResetBoard.UseVisualStyleBackColor = True
+        Me.btn_MoreGames.Location = New System.Drawing.Point(834, 493)
+        Me.btn_MoreGames.Name = "btn_MoreGames"
+        Me.btn_MoreGames.Size = New System.Drawing.Size(129, 32)
+        Me.btn_MoreGames.TabIndex = 32
+        Me.btn_MoreGames.UseVisualStyleBackColor = True
         '
         'lblTimeReaming
         '
@@ -255,10 +255,10 @@ Partial Class Main
         Me.Controls.Add(Me.lblLevel)
         Me.Controls.Add(Me.lblPoints)
         Me.Controls.Add(Me.lblTimeReaming)
-        Me.Controls.Add(Me.btn_ResetBoard)
+        Me.Controls.Add(Me.btn_MoreGames)
         Me.Controls.Add(Me.btn_Load)
         Me.Controls.Add(Me.btn_Save)
-        Me.Controls.Add(Me.btn_GameMenu)
+        Me.Controls.Add(Me.btn_Instructions)
         Me.Controls.Add(Me.AxWindowsMediaPlayer1)
         Me.Cursor = System.Windows.Forms.Cursors.Cross
         Me.DoubleBuffered = True
@@ -273,10 +273,10 @@ Partial Class Main
 
     End Sub
     Friend WithEvents Timer As System.Windows.Forms.Timer
-    Friend WithEvents btn_GameMenu As System.Windows.Forms.Button
+    Friend WithEvents btn_Instructions As System.Windows.Forms.Button
     Friend WithEvents btn_Save As System.Windows.Forms.Button
     Friend WithEvents btn_Load As System.Windows.Forms.Button
-    Friend WithEvents btn_ResetBoard As System.Windows.Forms.Button
+    Friend WithEvents btn_MoreGames As System.Windows.Forms.Button
     Friend WithEvents lblTimeReaming As System.Windows.Forms.Label
     Friend WithEvents lblPoints As System.Windows.Forms.Label
     Friend WithEvents lblLevel As System.Windows.Forms.Label

@@ -278,7 +278,7 @@ Public Class Main
         End If
     End Sub
 
-    Private Sub btn_GameMenu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_GameMenu.Click
+    Private Sub btn_Instructions_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Instructions.Click
         Instructions.Show()
     End Sub
 
@@ -299,7 +299,7 @@ Public Class Main
     ''' <summary>
     ''' This button sits under the "More Games" label and opens the site in the default browser.
     ''' </summary>
-    Private Sub btn_ResetBoard_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_ResetBoard.Click
+    Private Sub btn_MoreGames_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_MoreGames.Click
         Process.Start("http://www.uokgames.example")
     End Sub
 

@@ -200,7 +200,7 @@ Public Class JobTests
         Raise(instructions.lblExit, "OnClick")
         Assert.False(IsOpen(Of Instructions)())
 
-        Raise(NewBoard().btn_GameMenu, "OnClick")
+        Raise(NewBoard().btn_Instructions, "OnClick")
         Assert.True(IsOpen(Of Instructions)())
     End Sub
 
