@@ -23,7 +23,7 @@ Partial Class Credits
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
-        Me.lblSaveLoad = New System.Windows.Forms.Label()
+        Me.lblCredits = New System.Windows.Forms.Label()
         Me.CreditCycler = New System.Windows.Forms.Timer(Me.components)
         Me.Label2 = New System.Windows.Forms.Label()
         Me.Label1 = New System.Windows.Forms.Label()
@@ -33,18 +33,18 @@ Partial Class Credits
         Me.Label3 = New System.Windows.Forms.Label()
         Me.SuspendLayout()
         '
-        'lblSaveLoad
+        'lblCredits
         '
-        Me.lblSaveLoad.AutoSize = True
-        Me.lblSaveLoad.BackColor = System.Drawing.Color.Transparent
-        Me.lblSaveLoad.Font = New System.Drawing.Font("Arial", 36.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblSaveLoad.ForeColor = System.Drawing.Color.White
-        Me.lblSaveLoad.Location = New System.Drawing.Point(414, 109)
-        Me.lblSaveLoad.Name = "lblSaveLoad"
-        Me.lblSaveLoad.Size = New System.Drawing.Size(190, 56)
-        Me.lblSaveLoad.TabIndex = 38
-        Me.lblSaveLoad.Text = "Credits"
-        Me.lblSaveLoad.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lblCredits.AutoSize = True
+        Me.lblCredits.BackColor = System.Drawing.Color.Transparent
+        Me.lblCredits.Font = New System.Drawing.Font("Arial", 36.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblCredits.ForeColor = System.Drawing.Color.White
+        Me.lblCredits.Location = New System.Drawing.Point(414, 109)
+        Me.lblCredits.Name = "lblCredits"
+        Me.lblCredits.Size = New System.Drawing.Size(190, 56)
+        Me.lblCredits.TabIndex = 38
+        Me.lblCredits.Text = "Credits"
+        Me.lblCredits.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'CreditCycler
         '
@@ -127,7 +127,7 @@ Partial Class Credits
         Me.Controls.Add(Me.btn_GameMenu)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.Label2)
-        Me.Controls.Add(Me.lblSaveLoad)
+        Me.Controls.Add(Me.lblCredits)
         Me.DoubleBuffered = True
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedToolWindow
         Me.Name = "Credits"
@@ -137,7 +137,7 @@ Partial Class Credits
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents lblSaveLoad As System.Windows.Forms.Label
+    Friend WithEvents lblCredits As System.Windows.Forms.Label
     Friend WithEvents CreditCycler As System.Windows.Forms.Timer
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents Label1 As System.Windows.Forms.Label

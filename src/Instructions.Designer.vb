@@ -31,23 +31,23 @@ Partial Class Instructions
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Instructions))
-        Me.btnNewGame = New System.Windows.Forms.Label()
+        Me.lblHowToPlay = New System.Windows.Forms.Label()
         Me.rtbGameInstructions = New System.Windows.Forms.RichTextBox()
         Me.lblExit = New System.Windows.Forms.Label()
         Me.SuspendLayout()
         '
-        'btnNewGame
+        'lblHowToPlay
         '
-        Me.btnNewGame.AutoSize = True
-        Me.btnNewGame.BackColor = System.Drawing.Color.Transparent
-        Me.btnNewGame.Font = New System.Drawing.Font("Arial", 21.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.btnNewGame.ForeColor = System.Drawing.Color.White
-        Me.btnNewGame.Location = New System.Drawing.Point(416, 59)
-        Me.btnNewGame.Name = "btnNewGame"
-        Me.btnNewGame.Size = New System.Drawing.Size(186, 34)
-        Me.btnNewGame.TabIndex = 41
-        Me.btnNewGame.Text = "How To Play"
-        Me.btnNewGame.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lblHowToPlay.AutoSize = True
+        Me.lblHowToPlay.BackColor = System.Drawing.Color.Transparent
+        Me.lblHowToPlay.Font = New System.Drawing.Font("Arial", 21.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblHowToPlay.ForeColor = System.Drawing.Color.White
+        Me.lblHowToPlay.Location = New System.Drawing.Point(416, 59)
+        Me.lblHowToPlay.Name = "lblHowToPlay"
+        Me.lblHowToPlay.Size = New System.Drawing.Size(186, 34)
+        Me.lblHowToPlay.TabIndex = 41
+        Me.lblHowToPlay.Text = "How To Play"
+        Me.lblHowToPlay.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'rtbGameInstructions
         '
@@ -83,7 +83,7 @@ Partial Class Instructions
         Me.ClientSize = New System.Drawing.Size(1018, 744)
         Me.Controls.Add(Me.lblExit)
         Me.Controls.Add(Me.rtbGameInstructions)
-        Me.Controls.Add(Me.btnNewGame)
+        Me.Controls.Add(Me.lblHowToPlay)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedToolWindow
         Me.Name = "Instructions"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
@@ -92,7 +92,7 @@ Partial Class Instructions
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents btnNewGame As System.Windows.Forms.Label
+    Friend WithEvents lblHowToPlay As System.Windows.Forms.Label
     Friend WithEvents rtbGameInstructions As System.Windows.Forms.RichTextBox
     Friend WithEvents lblExit As System.Windows.Forms.Label
 End Class
