@@ -10,8 +10,8 @@ Public Class Main
     ''' </summary>
     Dim Blocks((BlockMax)) As PictureBox    'The Maximim Array Size of each index
     Dim Bombs((BlockMax)) As Boolean        'Check is we have a bomb
-    Dim Ticker1((BlockMax)) As Integer      'This ticker is either 1 or 0 if select
-    Dim Ticker2((BlockMax)) As Integer      'This ticket is the value if we have a bomb
+    Dim PopTicker((BlockMax)) As Integer    'This ticker is either 1 or 0 if select
+    Dim BombTicker((BlockMax)) As Integer   'This ticket is the value if we have a bomb
     Dim Randomblock As New Random           'Random Number Generator
 
     Public Sub Main_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -59,8 +59,8 @@ Public Class Main
             'Controls to show which block the cursor is on
             pb.BringToFront()
             pb.BackColor = Color.Transparent
-            Ticker1(i) = 0
-            Ticker2(i) = 0
+            PopTicker(i) = 0
+            BombTicker(i) = 0
             Blocks(i) = pb
             'location settings for our game rows that were adjusted
             pb.Location = New Point((i Mod BlockCols) * BlockSize + 265, ((i \ BlockCols) Mod BlockRows) * BlockSize + 27)
@@ -94,29 +94,29 @@ Public Class Main
         If Bombs(index) Then
             ' A ticker of 0 means idle, and setting it to 1 lets the next Timer tick start the
             ' explosion.
-            If Ticker2(index) = 0 Then
-                Ticker2(index) = 1
+            If BombTicker(index) = 0 Then
+                BombTicker(index) = 1
             Else
                 Bombs(index) = RandomBlockType()
                 If Bombs(index) Then
                     Blocks(index).BackgroundImage = My.Resources.ice_bomb_block
                 Else
                     Blocks(index).BackgroundImage = My.Resources.ice_block
-                    Ticker1(index) = 0
+                    PopTicker(index) = 0
                 End If
-                Ticker2(index) = 0
+                BombTicker(index) = 0
             End If
 
         Else
             ' Setting 1 starts the pop animation on the next tick.
-            If Ticker1(index) = 0 Then
-                Ticker1(index) = 1
+            If PopTicker(index) = 0 Then
+                PopTicker(index) = 1
             Else
                 ' A second click during a pop turns the block into a bomb and starts its
                 ' explosion.
                 Bombs(index) = True
                 Blocks(index).BackgroundImage = My.Resources.ice_bomb_block
-                Ticker2(index) = 1
+                BombTicker(index) = 1
             End If
 
         End If
@@ -125,11 +125,11 @@ Public Class Main
     Public Sub Timer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Timer.Tick
         For index As Integer = 0 To BlockMax
             If Bombs(index) Then
-                Select Case Ticker2(index)
+                Select Case BombTicker(index)
                     Case 0
                         ' Set to -1 so the increment below leaves it at 0, keeping idle blocks
                         ' idle.
-                        Ticker2(index) = -1
+                        BombTicker(index) = -1
 
                     Case 1
                         Blocks(index).BackgroundImage = My.Resources.Boom_1
@@ -160,20 +160,20 @@ Public Class Main
                         If Bombs(index) Then
                             Blocks(index).BackgroundImage = My.Resources.ice_bomb_block
                             ' -1 plus the increment below leaves the new bomb idle at 0.
-                            Ticker2(index) = -1
+                            BombTicker(index) = -1
                         Else
                             Blocks(index).BackgroundImage = My.Resources.ice_block
-                            ' Ticker1 is not incremented on this pass; the non-bomb branch brings
+                            ' PopTicker is not incremented on this pass; the non-bomb branch brings
                             ' it from -1 to 0 on the next tick.
-                            Ticker1(index) = -1
+                            PopTicker(index) = -1
                         End If
                 End Select
-                Ticker2(index) += 1
+                BombTicker(index) += 1
 
             Else 'No BOMB
-                Select Case Ticker1(index)
+                Select Case PopTicker(index)
                     Case 0
-                        Ticker1(index) = -1
+                        PopTicker(index) = -1
 
                     Case 1
                         Blocks(index).BackgroundImage = My.Resources.Frame_1
@@ -208,14 +208,14 @@ Public Class Main
                         Bombs(index) = RandomBlockType()
                         If Bombs(index) Then
                             Blocks(index).BackgroundImage = My.Resources.ice_bomb_block
-                            Ticker2(index) = -1
+                            BombTicker(index) = -1
                         Else
                             Blocks(index).BackgroundImage = My.Resources.ice_block
-                            Ticker1(index) = -1
+                            PopTicker(index) = -1
                         End If
 
                 End Select
-                Ticker1(index) += 1
+                PopTicker(index) += 1
             End If
         Next
     End Sub
