@@ -18,25 +18,21 @@ Public Class Save_Load_Menu
             lblSaveLoad.Text = "Saving"
             Storage.Saving = False
 
-            ' A fresh instance is enough, because its properties read the shared fields and so
-            ' hold the current progress.
-            Dim storageWrite As New Storage
-            Dim saveFileString As New XmlSerializer(GetType(Storage))
+            Dim saveSerializer As New XmlSerializer(GetType(Storage))
             Dim file As New StreamWriter("BlockBuster.bbs")
-            saveFileString.Serialize(file, storageWrite)
+            saveSerializer.Serialize(file, Storage)
             file.Close()
         ElseIf Storage.Loading = True AndAlso File.Exists("BlockBuster.bbs") Then
             lblSaveLoad.Text = "Loading"
-            Dim loadFileString As New XmlSerializer(GetType(Storage))
+            Dim loadSerializer As New XmlSerializer(GetType(Storage))
             Dim stream As New FileStream("BlockBuster.bbs", FileMode.Open)
             Dim readerSettings As New XmlReaderSettings()
             readerSettings.DtdProcessing = DtdProcessing.Prohibit
             readerSettings.XmlResolver = Nothing
             Dim reader As XmlReader = XmlReader.Create(stream, readerSettings)
-            Dim storageRead As Storage
             ' Deserializing runs each property setter, which writes the file's values into the
             ' shared fields.
-            storageRead = DirectCast(loadFileString.Deserialize(reader), Storage)
+            loadSerializer.Deserialize(reader)
             reader.Close()
             stream.Close()
             ' Set again because deserializing just overwrote it with the value stored in the file.
