@@ -1,6 +1,6 @@
 Imports Microsoft.VisualBasic.ApplicationServices
 
-''' <summary>One test for each job in the order of JOBS.md; the web links (job 12) need a browser.</summary>
+''' <summary>One test for each thing the game lets a player do; the web links need a browser and have none.</summary>
 Public Class JobTests
     Inherits GameTest
 

@@ -1,4 +1,4 @@
-''' <summary>The rules that the jobs rest on: clicks during an animation, thresholds, level-up endings,
+''' <summary>The rules that the game rests on: clicks during an animation, thresholds, level-up endings,
 ''' the saved values and the credits' cycle.</summary>
 Public Class RuleTests
     Inherits GameTest
