@@ -22,7 +22,7 @@ Partial Class Buy_Now
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.lblBlockBuster = New System.Windows.Forms.Label()
+        Me.lblBuyNow = New System.Windows.Forms.Label()
         Me.btnBuyNow = New System.Windows.Forms.Button()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.Label2 = New System.Windows.Forms.Label()
@@ -32,18 +32,18 @@ Partial Class Buy_Now
         Me.Label6 = New System.Windows.Forms.Label()
         Me.SuspendLayout()
         '
-        'lblBlockBuster
+        'lblBuyNow
         '
-        Me.lblBlockBuster.AutoSize = True
-        Me.lblBlockBuster.BackColor = System.Drawing.Color.Transparent
-        Me.lblBlockBuster.Font = New System.Drawing.Font("Arial", 48.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblBlockBuster.ForeColor = System.Drawing.Color.White
-        Me.lblBlockBuster.Location = New System.Drawing.Point(357, 326)
-        Me.lblBlockBuster.Name = "lblBlockBuster"
-        Me.lblBlockBuster.Size = New System.Drawing.Size(305, 75)
-        Me.lblBlockBuster.TabIndex = 44
-        Me.lblBlockBuster.Text = "Buy Now"
-        Me.lblBlockBuster.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lblBuyNow.AutoSize = True
+        Me.lblBuyNow.BackColor = System.Drawing.Color.Transparent
+        Me.lblBuyNow.Font = New System.Drawing.Font("Arial", 48.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblBuyNow.ForeColor = System.Drawing.Color.White
+        Me.lblBuyNow.Location = New System.Drawing.Point(357, 326)
+        Me.lblBuyNow.Name = "lblBuyNow"
+        Me.lblBuyNow.Size = New System.Drawing.Size(305, 75)
+        Me.lblBuyNow.TabIndex = 44
+        Me.lblBuyNow.Text = "Buy Now"
+        Me.lblBuyNow.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'btnBuyNow
         '
@@ -146,7 +146,7 @@ Partial Class Buy_Now
         Me.Controls.Add(Me.Label2)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.btnBuyNow)
-        Me.Controls.Add(Me.lblBlockBuster)
+        Me.Controls.Add(Me.lblBuyNow)
         Me.DoubleBuffered = True
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedToolWindow
         Me.Name = "Buy_Now"
@@ -156,7 +156,7 @@ Partial Class Buy_Now
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents lblBlockBuster As System.Windows.Forms.Label
+    Friend WithEvents lblBuyNow As System.Windows.Forms.Label
     Friend WithEvents btnBuyNow As System.Windows.Forms.Button
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents Label2 As System.Windows.Forms.Label

@@ -24,7 +24,7 @@ Partial Class Game_Over
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
         Me.lblGameOver = New System.Windows.Forms.Label()
-        Me.lblNewGame = New System.Windows.Forms.Label()
+        Me.lblReturnToMenu = New System.Windows.Forms.Label()
         Me.btn_GameMenu = New System.Windows.Forms.Button()
         Me.FlashTimer = New System.Windows.Forms.Timer(Me.components)
         Me.lblBlockBuster = New System.Windows.Forms.Label()
@@ -43,18 +43,18 @@ Partial Class Game_Over
         Me.lblGameOver.Text = "Game Over"
         Me.lblGameOver.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'lblNewGame
+        'lblReturnToMenu
         '
-        Me.lblNewGame.AutoSize = True
-        Me.lblNewGame.BackColor = System.Drawing.Color.Transparent
-        Me.lblNewGame.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblNewGame.ForeColor = System.Drawing.Color.White
-        Me.lblNewGame.Location = New System.Drawing.Point(401, 443)
-        Me.lblNewGame.Name = "lblNewGame"
-        Me.lblNewGame.Size = New System.Drawing.Size(217, 22)
-        Me.lblNewGame.TabIndex = 41
-        Me.lblNewGame.Text = "Return To Game Menu"
-        Me.lblNewGame.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lblReturnToMenu.AutoSize = True
+        Me.lblReturnToMenu.BackColor = System.Drawing.Color.Transparent
+        Me.lblReturnToMenu.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblReturnToMenu.ForeColor = System.Drawing.Color.White
+        Me.lblReturnToMenu.Location = New System.Drawing.Point(401, 443)
+        Me.lblReturnToMenu.Name = "lblReturnToMenu"
+        Me.lblReturnToMenu.Size = New System.Drawing.Size(217, 22)
+        Me.lblReturnToMenu.TabIndex = 41
+        Me.lblReturnToMenu.Text = "Return To Game Menu"
+        Me.lblReturnToMenu.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'btn_GameMenu
         '
@@ -91,7 +91,7 @@ Partial Class Game_Over
         Me.ClientSize = New System.Drawing.Size(1018, 744)
         Me.Controls.Add(Me.lblBlockBuster)
         Me.Controls.Add(Me.btn_GameMenu)
-        Me.Controls.Add(Me.lblNewGame)
+        Me.Controls.Add(Me.lblReturnToMenu)
         Me.Controls.Add(Me.lblGameOver)
         Me.DoubleBuffered = True
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedToolWindow
@@ -103,7 +103,7 @@ Partial Class Game_Over
 
     End Sub
     Friend WithEvents lblGameOver As System.Windows.Forms.Label
-    Friend WithEvents lblNewGame As System.Windows.Forms.Label
+    Friend WithEvents lblReturnToMenu As System.Windows.Forms.Label
     Friend WithEvents btn_GameMenu As System.Windows.Forms.Button
     Friend WithEvents FlashTimer As System.Windows.Forms.Timer
     Friend WithEvents lblBlockBuster As System.Windows.Forms.Label

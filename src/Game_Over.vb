@@ -12,13 +12,13 @@ Public Class Game_Over
             'Even - Flash Label White
             Ticker = 1
             lblGameOver.ForeColor = Color.White
-            lblNewGame.ForeColor = Color.White
+            lblReturnToMenu.ForeColor = Color.White
             lblBlockBuster.ForeColor = Color.White
         Else
             'Odd - Flash Label Aqua
             Ticker -= 1
             lblGameOver.ForeColor = Color.Aqua
-            lblNewGame.ForeColor = Color.Aqua
+            lblReturnToMenu.ForeColor = Color.Aqua
             lblBlockBuster.ForeColor = Color.Aqua
         End If
 
